@@ -63,8 +63,8 @@ Partial Public Class Form1
                 End
             Case True
                 WAV_FileName = "lucky-day.wav"
-                ' PlayedWAV is set only after PlayWAVfile returns, and End follows immediately.
-                PlayWAVfile()
+                ' PlayedWAV is set only after PlayExitWAVfile returns, and End follows immediately.
+                PlayExitWAVfile()
 
                 PlayedWAV = True
                 End
