@@ -24,7 +24,8 @@ Friend Module Helpers
     ''' Windows already open when it starts are left to the caller.
     ''' </summary>
     Function Answer(act As Action, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
-        Dim seen As New List(Of String), done As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim seen As New List(Of String), open As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim done As New HashSet(Of Form)(open)
         Dim t As New Timer With {.Interval = 20}
         AddHandler t.Tick, Sub()
                                For Each d In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible AndAlso Not done.Contains(x)).ToList()
@@ -44,6 +45,10 @@ Friend Module Helpers
             act()
         Finally
             t.Dispose()
+            ' Mono's finalizer of a dialog fails at exit when the window that owned it is gone.
+            For Each d In done.Except(open)
+                d.Owner = Nothing
+            Next
         End Try
         Return seen
     End Function
