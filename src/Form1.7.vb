@@ -47,8 +47,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub mnu_Help_Contents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Help_Contents.Click
-        ' The path is relative to the folder holding the executable, not the current directory.
-        System.Diagnostics.Process.Start(Application.StartupPath & "\Help\Quick Action Help.chm")
+        ' The path is relative to the folder holding the executable, not the current directory. Its
+        ' separators are the system's, since the file name is handed to another program.
+        Dim HelpFile As String = System.IO.Path.Combine(Application.StartupPath, "Help", "Quick Action Help.chm")
+        ' Mono starts only programs this way, so on Unix the desktop's opener is started with the file.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", """" & HelpFile & """")
+        Else
+            System.Diagnostics.Process.Start(HelpFile)
+        End If
     End Sub
 
     Private Sub mnu_Help_About_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Help_About.Click
