@@ -6,9 +6,11 @@ Partial Public Class Form1
 ''' Converts the running count in NumCards into a true count by dividing it by the decks still left,
 ''' NumDecks minus DeckUsed, and shows the result in lbl_Card_Count. DeckUsed is matched only on
 ''' exact quarter-deck steps. Any other value, or a NumDecks other than 1, 2, 6 or 8, matches no
-''' Case and leaves both NumCards and the label unchanged.
+''' Case and leaves both NumCards and the label unchanged. So does a shoe with every deck played,
+''' since no deck is left to divide by.
 ''' </summary>
 Public Sub GetTrueCount()
+    If DeckUsed = NumDecks Then Exit Sub
     Select Case NumDecks
         Case 1: 'START OF ONE DECK SELECTION
             Select Case DeckUsed

@@ -99,6 +99,10 @@ Public Class CountTests
     <InlineData(2, 0.25, 7, 4)>
     <InlineData(6, 2, 10, 2)>
     <InlineData(8, 0.25, 8, 1)>
+    <InlineData(1, 1, 2, 2)>
+    <InlineData(2, 2, 2, 2)>
+    <InlineData(6, 6, 2, 2)>
+    <InlineData(8, 8, 2, 2)>
     Sub GetTrueCount_divides_by_the_decks_left_and_rounds(decks As Integer, used As Double, running As Integer, expected As Integer)
         Using f = NewMain()
             NumDecks = decks
