@@ -83,9 +83,11 @@ Module mod_Card_Routines
 				Next I
 				
 				
-				strTemp = Left(strTemp, 307)
+				' The string is 314 characters: Left drops the "0-0" of the spare slots 105 and 106,
+				' so a dash still ends the last card.
+				strTemp = Left(strTemp, 311)
 				' Right drops the leading "-0-" that the empty slot 0 adds.
-				strAllCards = Right(strTemp, 304)
+				strAllCards = Right(strTemp, 308)
 				
 				
 			Case 6
@@ -116,8 +118,9 @@ Module mod_Card_Routines
 				Next I
 				
 				strTemp = Left(strTemp, 1143)
-				' Right drops the leading "-0-" that the empty slot 0 adds.
-				strAllCards = Right(strTemp, 1139)
+				' Right drops the leading "-0-" that the empty slot 0 adds. There is no spare slot, so
+				' the dash that ends the last card is added here.
+				strAllCards = Right(strTemp, 1139) & "-"
 				
 			Case 8
 				
@@ -147,8 +150,9 @@ Module mod_Card_Routines
 				Next I
 				
 				strTemp = Left(strTemp, 1559)
-				' Right drops the leading "-0-" that the empty slot 0 adds.
-				strAllCards = Right(strTemp, 1555)
+				' Right drops the leading "-0-" that the empty slot 0 adds. The loop stops before the
+				' spare slots, so the dash that ends the last card is added here.
+				strAllCards = Right(strTemp, 1555) & "-"
 				
 		End Select
 		

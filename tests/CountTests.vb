@@ -152,21 +152,22 @@ Public Class CountTests
     End Sub
 
     <Theory>
-    <InlineData(1, 52)>
-    <InlineData(2, 84)>
-    <InlineData(6, 251)>
-    <InlineData(8, 334)>
-    Sub Shuffled_shoe_deals_each_card_once_with_its_picture(decks As Integer, dealt As Integer)
+    <InlineData(1)>
+    <InlineData(2)>
+    <InlineData(6)>
+    <InlineData(8)>
+    Sub Shuffled_shoe_deals_each_card_once_with_its_picture(decks As Integer)
         NumDecks = decks
         Shuffle_Cards()
         Dim seen As New HashSet(Of Integer)
-        For card = 1 To dealt
+        For card = 1 To decks * 52
             GetCardValue()
             Load_Card()
             Assert.InRange(TempCard, 1, decks * 52)
             Assert.True(seen.Add(TempCard), "card " & TempCard & " dealt twice")
             Assert.Same(CardPicture(TempCard), CardForm.pic_Card.Image)
         Next
+        Assert.Equal("", strAllCards)
     End Sub
 
     <Fact> Sub New_Count_is_refused_at_a_running_count_of_0_then_resets_everything()
