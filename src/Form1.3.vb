@@ -68,9 +68,9 @@ Partial Public Class Form1
                 Exit Sub
             End If
         Else
-            ' NumCards holds the running count (plus adds 1, minus subtracts 1), not the number of
-            ' cards seen.
-            If NumCards = 0 Then
+            ' TotalCards is the number of cards seen. The running count in NumCards can be back at 0
+            ' after cards have been entered.
+            If TotalCards = 0 Then
                 MsgBox("You cannot start a New Count until you have  " & NL & _
                         "started to enter your present count.  ", MsgBoxStyle.Exclamation, "Counting Alert")
                 Exit Sub

@@ -11,7 +11,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
         Else
-            If NumCards = 0 Then
+            If TotalCards = 0 Then
                 MsgBox("You cannot start a New Count until you have  " & NL & _
                 "started to enter your present count.  ", MsgBoxStyle.Exclamation, "Counting Alert")
                 Exit Sub

@@ -170,15 +170,19 @@ Public Class CountTests
         Assert.Equal("", strAllCards)
     End Sub
 
-    <Fact> Sub New_Count_is_refused_at_a_running_count_of_0_then_resets_everything()
+    <Fact> Sub New_Count_is_refused_before_the_first_card_then_resets_everything()
         Using f = NewMain()
+            f.button_Start.PerformClick()
+            Assert.StartsWith("Counting Alert|You cannot start a New Count", Answer(AddressOf f.button_New_Count.PerformClick).Single())
+            f.button_Plus.PerformClick()
+            f.button_Minus.PerformClick() ' a running count of 0 after two cards
+            Assert.Empty(Answer(AddressOf f.mnu_File_NewCount.PerformClick))
+            Assert.Equal(0, TotalCards)
             f.button_Start.PerformClick()
             f.button_Plus.PerformClick()
             f.button_Minus.PerformClick()
-            Assert.StartsWith("Counting Alert|You cannot start a New Count", Answer(AddressOf f.button_New_Count.PerformClick).Single())
-            f.button_Plus.PerformClick()
             WaitFor(Function() f.pic_BJ.Image IsNot f.pic_Hold_BJ.Image)
-            f.button_New_Count.PerformClick()
+            Assert.Empty(Answer(AddressOf f.button_New_Count.PerformClick))
             Assert.Equal("Ready for Count", f.lbl_Action.Text)
             Assert.Equal({"0", "0", "0", "0"}, {f.lbl_Card_Count, f.lbl_Deck_Count, f.lbl_Total_Cards, f.lbl_Cards_Left}.Select(Function(l) l.Text))
             Assert.Same(f.pic_Hold_BJ.Image, f.pic_BJ.Image)
