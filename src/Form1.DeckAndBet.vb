@@ -186,7 +186,6 @@ Update_Action:
     ''' not 1, 2, 6 or 8, the label keeps its previous text.
     ''' </summary>
     Sub UpdateAction()
-        Dim cTrue As Boolean = True
 
         ' Aggressive is Boolean, so the ElseIf below is taken whenever this test fails.
         If Aggressive = False Then
@@ -258,7 +257,7 @@ Update_Action:
             End If
 
 
-        ElseIf Aggressive = cTrue Then
+        ElseIf Aggressive = True Then
 
             ' In the bold scheme the cap grows with the deck count: 5 units for one deck, 6 for
             ' two, 7 for six and 8 for eight.
@@ -402,7 +401,6 @@ Update_Action:
     ''' only afterwards.
     ''' </summary>
     Sub DeckMessage()
-        Dim cTrue As Boolean = True
         Const NewCardOne As String = "Blackjack: Single Deck Pitch  ", _
                NewCardTwo As String = "Blackjack: Double Deck Pitch  "
         Select Case NumDecks
@@ -451,7 +449,7 @@ Update_Action:
 
         ' Both branches leave only New Count enabled, so in either mode the user must start a new
         ' count to go on.
-        If CardsAutoPilot = cTrue Then
+        If CardsAutoPilot = True Then
             button_Pause_Count.Enabled = False
             button_True_Count.Enabled = False
             button_Start.Enabled = False
@@ -510,8 +508,6 @@ Update_Action:
     ''' </summary>
     Private Sub mnu_File_Select(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnu_File.Select
 
-        Dim MsgTrue As Boolean = True
-
         If button_New_Count.Enabled = False Then
             mnu_File_NewCount.Enabled = False
         Else
@@ -542,7 +538,7 @@ Update_Action:
             End If
             mnu_File_PauseCount.Enabled = True
             ' The caption follows CountPaused, so one item both pauses and resumes.
-            If CountPaused = MsgTrue Then
+            If CountPaused = True Then
                 mnu_File_PauseCount.Text = "Resume Count"
             Else : mnu_File_PauseCount.Text = "Pause Count"
             End If
@@ -556,12 +552,10 @@ Update_Action:
     ''' </summary>
     Private Sub mnu_File_HaltCount_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnu_File_HaltCount.Click
 
-        Dim cTrue As Boolean = True
-
-        If CardsAutoPilot = cTrue Then
+        If CardsAutoPilot = True Then
 
             If CountStarted = True Then
-                If CountOver = cTrue Then
+                If CountOver = True Then
                     MsgBox("You cannot halt a count that  " & NL & _
                         "has already finished. " _
                     , MsgBoxStyle.Exclamation, "Counting Alert")

@@ -322,8 +322,6 @@ End Sub
 ''' option. The button for the current choice stays enabled.
 ''' </summary>
 Public Sub UpdateNumDecks()
-    Dim z As Boolean
-    z = True
     'START OF DECK VALUE UPDATE!
     If TotalCards > 1 Then
         Exit Sub
@@ -353,11 +351,10 @@ Public Sub UpdateNumDecks()
             rb_6_Decks.Enabled = False
             rb_8_Decks.Enabled = True
     End Select
-    ' z is always True, so this tests Checked directly. If neither style button is checked,
-    ' Aggressive keeps its earlier value.
-    If rb_Aggressive.Checked = z Then
+    ' If neither style button is checked, Aggressive keeps its earlier value.
+    If rb_Aggressive.Checked = True Then
         Aggressive = True
-    ElseIf rb_Conservative.Checked = z Then
+    ElseIf rb_Conservative.Checked = True Then
         Aggressive = False
     End If
     'To ensure neither both were clickable...

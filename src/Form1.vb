@@ -17,7 +17,6 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Extract User Selections
-        Dim blnTrue As Boolean = True
         ' The Data files are found under the current working directory, not the program folder. A
         ' missing file throws here and stops the load.
         strPath = CurDir()
@@ -45,7 +44,7 @@ Partial Public Class Form1
         FileClose(5)
 
         CardTimer.Enabled = False
-        If CardsAutoPilot = blnTrue Then
+        If CardsAutoPilot = True Then
             ' The timer interval must be at least 1, so a value below that in timer.dat throws
             ' here.
             CardTimer.Interval = TimerSec
@@ -60,10 +59,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub button_New_Count_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_New_Count.Click
-        Dim blnTrue As Boolean = True
 
-        If CardsAutoPilot = blnTrue Then
-            If CountPaused = blnTrue Then
+        If CardsAutoPilot = True Then
+            If CountPaused = True Then
                 Press_Resume_Start()
                 Exit Sub
             End If
@@ -115,14 +113,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub button_Start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_Start.Click
-        Dim blnTrue As Boolean = True
         ' While paused, any press resumes the count instead of starting a new one.
-        If CountPaused = blnTrue Then
+        If CountPaused = True Then
             Press_Resume_Start()
             Exit Sub
         End If
         StartButtonPressed = True
-        If CardsAutoPilot = blnTrue Then
+        If CardsAutoPilot = True Then
             button_Start.Enabled = False
             button_New_Count.Enabled = False
             button_New_Count.ForeColor = Color.Gray
@@ -190,7 +187,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub button_Pause_Count_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_Pause_Count.Click
-        Dim blnTrue As Boolean = True
 
         If CountStarted = False Then
             MsgBox("You cannot pause the count until your  " & NL & _
@@ -200,7 +196,7 @@ Partial Public Class Form1
 
         ' This button toggles between pause and resume, and its text and colour show which state
         ' is current.
-        If CountPaused = blnTrue Then
+        If CountPaused = True Then
             CountPaused = False
             button_Pause_Count.Text = "- Pause - Count"
             button_Pause_Count.ForeColor = Color.Black
@@ -220,8 +216,7 @@ Partial Public Class Form1
     ''' and stop at the cut point.
     ''' </summary>
     Private Sub button_Plus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_Plus.Click
-        Dim blnTrue As Boolean = True
-        If CountPaused = blnTrue Then
+        If CountPaused = True Then
             Press_Resume_Start()
             Exit Sub
         End If
@@ -304,8 +299,7 @@ Partial Public Class Form1
     ''' A zero card leaves the running count alone but still advances cards seen and cards left.
     ''' </summary>
     Private Sub button_Zero_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_Zero.Click
-        Dim blnTrue As Boolean = True
-        If CountPaused = blnTrue Then
+        If CountPaused = True Then
             Press_Resume_Start()
             Exit Sub
         End If
@@ -371,8 +365,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub button_Minus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button_Minus.Click
-        Dim blnTrue As Boolean = True
-        If CountPaused = blnTrue Then
+        If CountPaused = True Then
             Press_Resume_Start()
             Exit Sub
         End If

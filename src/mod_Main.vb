@@ -70,9 +70,7 @@ Module mod_Main
 	''' every call or the prefix is added twice. SND_SYNC blocks until the sound ends.
 	''' </summary>
 	Public Sub PlayWAVfile()
-		Dim Flag As Boolean
-		Flag = True
-		If Sound = Flag Then
+		If Sound = True Then
 			WAV_FileName = strPath & "/WAV/" & WAV_FileName
             sndPlaySound(WAV_FileName, SND_SYNC)
 		End If
