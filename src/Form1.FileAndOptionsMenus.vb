@@ -264,8 +264,6 @@ Partial Public Class Form1
 
     End Sub
     Private Sub mnu_Opt_CardAction_Manual_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardAction_Manual.Click
-        Dim Num_Write As Int32()
-
         ' A paused or running count is never switched mid-session; the helpers deal with it, and
         ' the mode, the buttons and auto-pilot.dat stay unchanged. The switch to manual only
         ' happens when no count has started or the count is over.
@@ -295,20 +293,16 @@ Partial Public Class Form1
             End With
 
             ' Output mode truncates the file, so auto-pilot.dat holds only the latest setting. The
-            ' Data folder under strpath must already exist, or FileOpen raises an error that
+            ' Data folder under strPath must already exist, or FileOpen raises an error that
             ' nothing in this handler catches.
-            FileOpen(5, strpath & "\Data\auto-pilot.dat", OpenMode.Output)
+            FileOpen(5, strPath & "\Data\auto-pilot.dat", OpenMode.Output)
 
             ' Write stores the Boolean in Visual Basic's delimited file format, which Input reads
             ' back as a Boolean.
             Write(5, CardsAutoPilot)
 
-            Num_Write = New Int32(0) {}
-            Num_Write(0) = 5
-
-            ' FileClose takes a list of file numbers. This one-element array closes only file 5,
-            ' so any other numbered file that is open stays open.
-            FileClose(Num_Write)
+            ' Only file 5 is closed, so any other numbered file that is open stays open.
+            FileClose(5)
 
             CardTimer.Enabled = False
         End If
@@ -392,8 +386,6 @@ Partial Public Class Form1
         End Select
     End Sub
     Private Sub mnu_Opt_CardSpeed_1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_1.Click
-        Dim Num_Write As Int32()
-
         ' Interval is in milliseconds. Speed 1 is 1000 ms, so CardTimer fires once a second; speed
         ' 10 is 10000 ms, so it fires once every ten seconds.
         TimerSec = 1000
@@ -405,176 +397,128 @@ Partial Public Class Form1
         ' Each settings file uses its own file number: 1 for sound, 2 for xsound, 4 for timer and
         ' 5 for auto-pilot. Keep them distinct, because opening a number that is already open
         ' raises an error.
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_2.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 2000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_3.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 3000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_4.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 4000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_5.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 5000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_6.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 6000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_7.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 7000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_8.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 8000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_9.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 9000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_CardSpeed_10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_CardSpeed_10.Click
-        Dim Num_Write As Int32()
-
         TimerSec = 10000
 
         With CardTimer
             .Interval = TimerSec
         End With
 
-        FileOpen(4, strpath & "\Data\timer.dat", OpenMode.Output)
+        FileOpen(4, strPath & "\Data\timer.dat", OpenMode.Output)
 
         Write(4, TimerSec)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 4
-
-        FileClose(Num_Write)
+        FileClose(4)
     End Sub
     Private Sub mnu_Opt_Sound_Select(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_Sound.Select
         ' The current state is checked, disabled and captioned as a status, and the opposite item
@@ -606,33 +550,23 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub mnu_Opt_Sound_On_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_Sound_On.Click
-        Dim Num_Write As Int32()
-
         Sound = True
 
         ' Output mode overwrites sound.dat, so it holds only the current Boolean.
-        FileOpen(1, strpath & "\Data\sound.dat", OpenMode.Output)
+        FileOpen(1, strPath & "\Data\sound.dat", OpenMode.Output)
 
         Write(1, Sound)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 1
-
-        FileClose(Num_Write)
+        FileClose(1)
     End Sub
     Private Sub mnu_Opt_Sound_Off_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_Sound_Off.Click
-        Dim Num_Write As Int32()
-
         Sound = False
 
-        FileOpen(1, strpath & "\Data\sound.dat", OpenMode.Output)
+        FileOpen(1, strPath & "\Data\sound.dat", OpenMode.Output)
 
         Write(1, Sound)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 1
-
-        FileClose(Num_Write)
+        FileClose(1)
     End Sub
     Private Sub mnu_Opt_xSound_Select(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_xSound.Select
         ' An xSound of True corresponds to the LDay item, and False corresponds to None.
@@ -659,34 +593,24 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub mnu_Opt_xSound_None_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_xSound_None.Click
-        Dim Num_Write As Int32()
-
         xSound = False
 
         ' xsound.dat is rewritten in full with the current value, using file number 2, which no
         ' other settings file uses.
-        FileOpen(2, strpath & "\Data\xsound.dat", OpenMode.Output)
+        FileOpen(2, strPath & "\Data\xsound.dat", OpenMode.Output)
 
         Write(2, xSound)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 2
-
-        FileClose(Num_Write)
+        FileClose(2)
     End Sub
     Private Sub mnu_Opt_xSound_LDay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Opt_xSound_LDay.Click
-        Dim Num_Write As Int32()
-
         xSound = True
 
-        FileOpen(2, strpath & "\Data\xsound.dat", OpenMode.Output)
+        FileOpen(2, strPath & "\Data\xsound.dat", OpenMode.Output)
 
         Write(2, xSound)
 
-        Num_Write = New Int32(0) {}
-        Num_Write(0) = 2
-
-        FileClose(Num_Write)
+        FileClose(2)
     End Sub
     Private Sub mnu_Int_Website_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Int_Website.Click
         ' BrowserPath names the program to run, and the URL is passed to it as an argument. If it
