@@ -397,14 +397,14 @@ Update_Action:
     ''' only afterwards.
     ''' </summary>
     Sub DeckMessage()
-        Const NewCardOne As String = "Blackjack: Single Deck Pitch  ", _
-               NewCardTwo As String = "Blackjack: Double Deck Pitch  "
+        Const SingleDeckHeading As String = "Blackjack: Single Deck Pitch  ", _
+               DoubleDeckHeading As String = "Blackjack: Double Deck Pitch  "
         Select Case NumDecks
 
             Case Is = 1
                 'This is '################### SINGLE DECK GAME ############################
 
-                MsgBox(NewCardOne & NL & _
+                MsgBox(SingleDeckHeading & NL & _
                     "  " & NL & _
                     "You have now counted a total of " & TotalCards & _
                     " dealt cards.  " & NL & _
@@ -417,7 +417,7 @@ Update_Action:
             Case Is = 2
                 '################# DOUBLE DECK GAME ##############################
 
-                MsgBox(NewCardTwo & NL & _
+                MsgBox(DoubleDeckHeading & NL & _
                     "  " & NL & _
                     "You have now counted a total of " & TotalCards & _
                     " dealt cards.  " & NL & _
