@@ -101,12 +101,12 @@ Partial Public Class Form1
     Friend WithEvents button_Pause_Count As System.Windows.Forms.Button
     Friend WithEvents picbox_Icon As System.Windows.Forms.PictureBox
     Friend WithEvents mnu_Int_Website As System.Windows.Forms.MenuItem
-    Friend WithEvents lbl_LeftCards As System.Windows.Forms.Label
-    Friend WithEvents lbl_CardsLeft As System.Windows.Forms.Label
+    Friend WithEvents lbl_Cards_Left_1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Cards_Left_2 As System.Windows.Forms.Label
     Friend WithEvents lbl_Total_Cards As System.Windows.Forms.Label
     Friend WithEvents mnu_Int_BJ As System.Windows.Forms.MenuItem
-    Friend WithEvents lbl_Total_Card As System.Windows.Forms.Label
-    Friend WithEvents lbl_Card_Total As System.Windows.Forms.Label
+    Friend WithEvents lbl_Cards_Seen_1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Cards_Seen_2 As System.Windows.Forms.Label
     Friend WithEvents lbl_Button_Recess As System.Windows.Forms.Label
     Friend WithEvents mnu_Int_BJ_Basics As System.Windows.Forms.MenuItem
     Friend WithEvents lbl_Decks_Used_2 As System.Windows.Forms.Label
@@ -210,11 +210,11 @@ Partial Public Class Form1
         Me.lbl_Decks_Used_1 = New System.Windows.Forms.Label
         Me.lbl_Decks_Used_2 = New System.Windows.Forms.Label
         Me.lbl_Deck_Count = New System.Windows.Forms.Label
-        Me.lbl_Total_Card = New System.Windows.Forms.Label
-        Me.lbl_Card_Total = New System.Windows.Forms.Label
+        Me.lbl_Cards_Seen_1 = New System.Windows.Forms.Label
+        Me.lbl_Cards_Seen_2 = New System.Windows.Forms.Label
         Me.lbl_Total_Cards = New System.Windows.Forms.Label
-        Me.lbl_LeftCards = New System.Windows.Forms.Label
-        Me.lbl_CardsLeft = New System.Windows.Forms.Label
+        Me.lbl_Cards_Left_1 = New System.Windows.Forms.Label
+        Me.lbl_Cards_Left_2 = New System.Windows.Forms.Label
         Me.lbl_Cards_Left = New System.Windows.Forms.Label
         Me.lbl_Divider = New System.Windows.Forms.Label
         Me.lbl_Strategy = New System.Windows.Forms.Label
@@ -553,18 +553,18 @@ Partial Public Class Form1
         Me.lbl_Deck_Count.Text = "0"
         Me.lbl_Deck_Count.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lbl_Total_Card
+        'lbl_Cards_Seen_1
         '
-        Me.lbl_Total_Card.Location = New System.Drawing.Point(284, 76)
-        Me.lbl_Total_Card.Name = "lbl_Total_Card"
-        Me.lbl_Total_Card.Size = New System.Drawing.Size(50, 16)
-        Me.lbl_Total_Card.TabIndex = 18
-        Me.lbl_Total_Card.Text = "Cards"
-        Me.lbl_Card_Total.Location = New System.Drawing.Point(284, 91)
-        Me.lbl_Card_Total.Name = "lbl_Card_Total"
-        Me.lbl_Card_Total.Size = New System.Drawing.Size(50, 16)
-        Me.lbl_Card_Total.TabIndex = 19
-        Me.lbl_Card_Total.Text = "Seen"
+        Me.lbl_Cards_Seen_1.Location = New System.Drawing.Point(284, 76)
+        Me.lbl_Cards_Seen_1.Name = "lbl_Cards_Seen_1"
+        Me.lbl_Cards_Seen_1.Size = New System.Drawing.Size(50, 16)
+        Me.lbl_Cards_Seen_1.TabIndex = 18
+        Me.lbl_Cards_Seen_1.Text = "Cards"
+        Me.lbl_Cards_Seen_2.Location = New System.Drawing.Point(284, 91)
+        Me.lbl_Cards_Seen_2.Name = "lbl_Cards_Seen_2"
+        Me.lbl_Cards_Seen_2.Size = New System.Drawing.Size(50, 16)
+        Me.lbl_Cards_Seen_2.TabIndex = 19
+        Me.lbl_Cards_Seen_2.Text = "Seen"
         '
         'lbl_Total_Cards
         '
@@ -578,18 +578,18 @@ Partial Public Class Form1
         Me.lbl_Total_Cards.Text = "0"
         Me.lbl_Total_Cards.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lbl_LeftCards
+        'lbl_Cards_Left_1
         '
-        Me.lbl_LeftCards.Location = New System.Drawing.Point(284, 109)
-        Me.lbl_LeftCards.Name = "lbl_LeftCards"
-        Me.lbl_LeftCards.Size = New System.Drawing.Size(50, 16)
-        Me.lbl_LeftCards.TabIndex = 21
-        Me.lbl_LeftCards.Text = "Cards"
-        Me.lbl_CardsLeft.Location = New System.Drawing.Point(284, 124)
-        Me.lbl_CardsLeft.Name = "lbl_CardsLeft"
-        Me.lbl_CardsLeft.Size = New System.Drawing.Size(50, 16)
-        Me.lbl_CardsLeft.TabIndex = 22
-        Me.lbl_CardsLeft.Text = "Left"
+        Me.lbl_Cards_Left_1.Location = New System.Drawing.Point(284, 109)
+        Me.lbl_Cards_Left_1.Name = "lbl_Cards_Left_1"
+        Me.lbl_Cards_Left_1.Size = New System.Drawing.Size(50, 16)
+        Me.lbl_Cards_Left_1.TabIndex = 21
+        Me.lbl_Cards_Left_1.Text = "Cards"
+        Me.lbl_Cards_Left_2.Location = New System.Drawing.Point(284, 124)
+        Me.lbl_Cards_Left_2.Name = "lbl_Cards_Left_2"
+        Me.lbl_Cards_Left_2.Size = New System.Drawing.Size(50, 16)
+        Me.lbl_Cards_Left_2.TabIndex = 22
+        Me.lbl_Cards_Left_2.Text = "Left"
         '
         'lbl_Cards_Left
         '
@@ -732,7 +732,7 @@ Partial Public Class Form1
         '
         Me.ClientSize = New System.Drawing.Size(420, 332)
         Me.ContextMenu = Me.cMNU
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.pic_BJ, Me.pic_Hold_BJ, Me.picbox_Card_Holder, Me.picbox_Icon, Me.lbl_Compliments, Me.button_Plus, Me.button_Zero, Me.button_Minus, Me.lbl_Plus, Me.lbl_Zero, Me.lbl_Minus, Me.lbl_Button_Recess, Me.lbl_Card_Cnt_1, Me.lbl_Card_Cnt_2, Me.lbl_Card_Count, Me.lbl_Decks_Used_1, Me.lbl_Decks_Used_2, Me.lbl_Deck_Count, Me.lbl_Total_Card, Me.lbl_Card_Total, Me.lbl_Total_Cards, Me.lbl_LeftCards, Me.lbl_CardsLeft, Me.lbl_Cards_Left, Me.lbl_Divider, Me.lbl_Strategy, Me.lbl_Action, Me.GroupBox1, Me.GroupBox2, Me.button_Start, Me.button_New_Count, Me.button_True_Count, Me.button_Pause_Count})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.pic_BJ, Me.pic_Hold_BJ, Me.picbox_Card_Holder, Me.picbox_Icon, Me.lbl_Compliments, Me.button_Plus, Me.button_Zero, Me.button_Minus, Me.lbl_Plus, Me.lbl_Zero, Me.lbl_Minus, Me.lbl_Button_Recess, Me.lbl_Card_Cnt_1, Me.lbl_Card_Cnt_2, Me.lbl_Card_Count, Me.lbl_Decks_Used_1, Me.lbl_Decks_Used_2, Me.lbl_Deck_Count, Me.lbl_Cards_Seen_1, Me.lbl_Cards_Seen_2, Me.lbl_Total_Cards, Me.lbl_Cards_Left_1, Me.lbl_Cards_Left_2, Me.lbl_Cards_Left, Me.lbl_Divider, Me.lbl_Strategy, Me.lbl_Action, Me.GroupBox1, Me.GroupBox2, Me.button_Start, Me.button_New_Count, Me.button_True_Count, Me.button_Pause_Count})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
