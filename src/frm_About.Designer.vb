@@ -16,7 +16,7 @@ Partial Public Class frm_About : Inherits System.Windows.Forms.Form
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    Friend WithEvents lbl_UVP As System.Windows.Forms.Label
+    Friend WithEvents lbl_Title As System.Windows.Forms.Label
     Friend WithEvents lbl_HiQS As System.Windows.Forms.Label
     Friend WithEvents lbl_SD As System.Windows.Forms.Label
     Friend WithEvents lbl_CR As System.Windows.Forms.Label
@@ -28,7 +28,7 @@ Partial Public Class frm_About : Inherits System.Windows.Forms.Form
     Friend WithEvents btn_Close As System.Windows.Forms.Button
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(frm_About))
-        Me.lbl_UVP = New System.Windows.Forms.Label
+        Me.lbl_Title = New System.Windows.Forms.Label
         Me.lbl_HiQS = New System.Windows.Forms.Label
         Me.lbl_SD = New System.Windows.Forms.Label
         Me.lbl_CR = New System.Windows.Forms.Label
@@ -40,15 +40,15 @@ Partial Public Class frm_About : Inherits System.Windows.Forms.Form
         Me.btn_Close = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'lbl_UVP
+        'lbl_Title
         '
-        Me.lbl_UVP.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbl_UVP.Location = New System.Drawing.Point(16, 8)
-        Me.lbl_UVP.Name = "lbl_UVP"
-        Me.lbl_UVP.Size = New System.Drawing.Size(248, 16)
-        Me.lbl_UVP.TabIndex = 1
-        Me.lbl_UVP.Text = "Blackjack Card Counting Pro"
-        Me.lbl_UVP.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lbl_Title.Font = New System.Drawing.Font("Arial", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbl_Title.Location = New System.Drawing.Point(16, 8)
+        Me.lbl_Title.Name = "lbl_Title"
+        Me.lbl_Title.Size = New System.Drawing.Size(248, 16)
+        Me.lbl_Title.TabIndex = 1
+        Me.lbl_Title.Text = "Blackjack Card Counting Pro"
+        Me.lbl_Title.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_HiQS
         '
@@ -148,7 +148,7 @@ Partial Public Class frm_About : Inherits System.Windows.Forms.Form
         Me.BackColor = System.Drawing.SystemColors.InactiveBorder
         Me.CancelButton = Me.btn_Close
         Me.ClientSize = New System.Drawing.Size(274, 240)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btn_Close, Me.lbl_W_4, Me.lbl_W_3, Me.lbl_W_2, Me.lbl_W_1, Me.lbl_V, Me.lbl_CR, Me.lbl_SD, Me.lbl_HiQS, Me.lbl_UVP})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.btn_Close, Me.lbl_W_4, Me.lbl_W_3, Me.lbl_W_2, Me.lbl_W_1, Me.lbl_V, Me.lbl_CR, Me.lbl_SD, Me.lbl_HiQS, Me.lbl_Title})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
