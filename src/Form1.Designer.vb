@@ -13,7 +13,6 @@ Partial Public Class Form1
     ''' </summary>
     Friend WithEvents mnu_Int_Programmers As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-#Region "    Main"
     ''' <summary>
     ''' This is the entry point. Application.Run shows the new form and runs the message loop on
     ''' this thread. It returns only after that form closes, so closing the form ends the program.
@@ -21,20 +20,15 @@ Partial Public Class Form1
     Shared Sub Main()
         System.Windows.Forms.Application.Run(New Form1)
     End Sub
-#End Region
-#Region "    Startup"
     ''' <summary>
     ''' A Windows Forms timer raises Tick on the UI thread through the message loop. Its handler can
     ''' therefore update labels and buttons directly, but a slow handler freezes the whole form
     ''' until it returns.
     ''' </summary>
     Friend WithEvents StartupTimer As System.Windows.Forms.Timer
-#End Region
-#Region "    Registration"
     Friend WithEvents lbl_Compliments As System.Windows.Forms.Label
     Friend WithEvents button_Minus As System.Windows.Forms.Button
     Friend WithEvents mnu_Int_Register As System.Windows.Forms.MenuItem
-#End Region
     Friend WithEvents lbl_Minus As System.Windows.Forms.Label
     Friend WithEvents button_Plus As System.Windows.Forms.Button
     Friend WithEvents button_Zero As System.Windows.Forms.Button
