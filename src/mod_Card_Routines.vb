@@ -166,9 +166,6 @@ Module mod_Card_Routines
 	''' error.
 	''' </summary>
 	Public Sub GetCardValue()
-		Dim CharCount As Short
-		
-		CharCount = 0
 		strTemp = ""
 		For I = 1 To 4
 			If Mid(strAllCards, I, 1) <> "-" Then
@@ -177,8 +174,6 @@ Module mod_Card_Routines
 				' TempCard is updated after every digit, so it holds the number read so far even
 				' when no dash follows.
 				TempCard = CInt(strTemp)
-				
-				CharCount = CharCount + 1
 			Else
 				TempCard = CInt(strTemp)
 				' Example: for "37-5-" the dash is at I = 3, so Z = 5 - 3 = 2 and the string
